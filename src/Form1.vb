@@ -462,6 +462,15 @@ Public Class Form1
         pic.Refresh()
     End Sub
 
+    Private Sub MostrarAjustador()
+        ' The handle is centred on the bottom-right corner of the box the pointer last entered,
+        ' so half of it lies over the box and the pointer reaches it without crossing the panel.
+        Dim punto As New Point((PictureBox9.Width / 2), (PictureBox9.Height / 2))
+        PictureBox9.Location = New Point(pictu.Right, pictu.Bottom) - punto
+        PictureBox9.BringToFront()
+        PictureBox9.Visible = True
+    End Sub
+
     Private Sub QuitarImagen()
         Try
             ' Only hiding happens here. The image stays assigned, but the slot is now free for

@@ -208,6 +208,7 @@ Public Class Form1Tests
             Assert.False(e.HasMorePages)
             Dim pixel = Function(x As Integer, y As Integer) hoja.GetPixel(x * 3, y * 3).ToArgb()
             Assert.Equal(Color.Red.ToArgb(), pixel(caja1.Left + 2, caja1.Top + 2))
+            ' Slot 2 lies over slot 1; hidden, it leaves slot 1's red showing there.
             Assert.Equal(Color.Red.ToArgb(), pixel(caja2.Left + 2, caja2.Top + 2))
             Assert.Equal(Color.Blue.ToArgb(), pixel(caja3.Right - 2, caja3.Bottom - 2))
             Assert.Equal(Color.White.ToArgb(), pixel(caja3.Right + 2, caja3.Bottom - 2))

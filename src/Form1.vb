@@ -153,8 +153,17 @@ Public Class Form1
     End Sub
 
     Private Sub AbreImagen(ByVal pic As PictureBox)
-        ' An unreadable or non-image file makes Image.FromFile throw, and nothing here catches it.
-        pic.Image = Image.FromFile(OpenFileDialog1.FileName)
+        Dim imagen As Image
+        Try
+            imagen = Image.FromFile(OpenFileDialog1.FileName)
+        Catch ex As Exception
+            ' An unreadable or non-image file is reported and the slot stays free.
+            MsgBox("No se pudo abrir la imagen:" & vbCr & OpenFileDialog1.FileName, MsgBoxStyle.Exclamation, "Abrir")
+            Exit Sub
+        End Try
+        ' A reused slot still holds the image it showed before it was removed; it is released here.
+        If pic.Image IsNot Nothing Then pic.Image.Dispose()
+        pic.Image = imagen
         ' The current box height is kept and the width follows the image's ratio. For example, an
         ' 800x600 image in a 90-high box gives a width of 120.
         pic.Width = (pic.Image.Width * pic.Height) / pic.Image.Height
@@ -540,11 +549,11 @@ Public Class Form1
             ' The old width is read before the assignment. MinimumSize keeps it at 30 or more, so
             ' the division below never divides by zero.
             Dim pos As Integer = pict.Width
-            ' The new width is the pointer's screen X minus the form's window X, the panel's X and
-            ' the box's X. For example, with the form at 100, the panel at 158, the box at 28 and
-            ' the pointer at 386, the width is 100. The designer MinimumSize of 30 clamps anything
-            ' smaller.
-            pict.Width = System.Windows.Forms.Control.MousePosition.X - Me.Location.X - Panel1.Location.X - pict.Location.X
+            ' The new width is the pointer's client X minus the panel's X and the box's X, so the
+            ' box ends at the pointer. For example, with the panel at 158, the box at 28 and the
+            ' pointer at client X 286, the width is 100. The designer MinimumSize of 30 clamps
+            ' anything smaller.
+            pict.Width = Me.PointToClient(System.Windows.Forms.Control.MousePosition).X - Panel1.Location.X - pict.Location.X
             ' The height is scaled by the ratio of new width to old width to keep proportions. For
             ' example, 80x90 widened to 100 gives 112.5, which is stored as 112.
             pict.Height = (pict.Height * pict.Width) / pos

@@ -50,14 +50,22 @@ Public Class Form1Tests
 
     ''' <summary>
     ''' Presses Button1 and answers the open dialog as a user would: the file name typed into the
-    ''' focused field, then Enter. Nothing for the file presses Cancel.
+    ''' focused field, then Enter. Nothing for the file presses Cancel. A message shown after the
+    ''' dialog is closed, and the result says whether one was.
     ''' </summary>
-    Private Sub Cargar(ByVal archivo As String)
+    Private Function Cargar(ByVal archivo As String) As Boolean
+        Dim dialogo As Form = Nothing, aviso As Boolean = False
         Using t As New Timer With {.Interval = 50}
             AddHandler t.Tick, Sub()
                                    Dim d As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-                                   If d Is f Then Return
-                                   t.Stop()
+                                   If d Is f OrElse d Is dialogo Then Return
+                                   If dialogo IsNot Nothing Then
+                                       t.Stop()
+                                       aviso = True
+                                       d.Close()
+                                       Return
+                                   End If
+                                   dialogo = d
                                    If archivo Is Nothing Then
                                        d.CancelButton.PerformClick()
                                    Else
@@ -68,7 +76,8 @@ Public Class Form1Tests
             t.Start()
             Llamar("Button1_Click", f, EventArgs.Empty)
         End Using
-    End Sub
+        Return aviso
+    End Function
 
     <Fact>
     Public Sub StartOpensTheWindowWithItsResources()
@@ -83,6 +92,10 @@ Public Class Form1Tests
     Public Sub LoadFillsTheFirstHiddenSlotInOrderAndKeepsTheRatio()
         Dim orden() As Integer = {1, 2, 3, 4, 5, 6, 7, 8, 10, 11, 12, 13}
         Cargar(Nothing)
+        Assert.DoesNotContain(orden, Function(n) Caja(n).Visible)
+        Dim mala As String = Foto(2, 2, Color.Red, Color.Red)
+        File.WriteAllText(mala, "no es una foto")
+        Assert.True(Cargar(mala))
         Assert.DoesNotContain(orden, Function(n) Caja(n).Visible)
 
         Dim roja As String = Foto(200, 100, Color.Red, Color.Red)

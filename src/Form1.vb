@@ -458,7 +458,7 @@ Public Class Form1
 
         ' Half the box size, so the box is centred under the pointer rather than hung from its
         ' corner.
-        Dim punt As New Point((pic.Width / 2), (pic.Height / 2))
+        Dim punt As New Point(pic.Width / 2, pic.Height / 2)
 
         ' The handle is raised after the dragged box so it stays on top of it.
         pic.BringToFront()
@@ -474,7 +474,7 @@ Public Class Form1
     Private Sub MostrarAjustador()
         ' The handle is centred on the bottom-right corner of the box the pointer last entered,
         ' so half of it lies over the box and the pointer reaches it without crossing the panel.
-        Dim punto As New Point((PictureBox9.Width / 2), (PictureBox9.Height / 2))
+        Dim punto As New Point(PictureBox9.Width / 2, PictureBox9.Height / 2)
         PictureBox9.Location = New Point(pictu.Right, pictu.Bottom) - punto
         PictureBox9.BringToFront()
         PictureBox9.Visible = True
@@ -558,7 +558,7 @@ Public Class Form1
             ' example, 80x90 widened to 100 gives 112.5, which is stored as 112.
             pict.Height = (pict.Height * pict.Width) / pos
             pict.Refresh()
-            Dim punto As New Point((PictureBox9.Width / 2), (PictureBox9.Height / 2))
+            Dim punto As New Point(PictureBox9.Width / 2, PictureBox9.Height / 2)
             PictureBox9.BringToFront()
             PictureBox9.Location = Me.PointToClient(System.Windows.Forms.Control.MousePosition) - Panel1.Location - punto
 

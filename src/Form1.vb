@@ -467,7 +467,7 @@ Public Class Form1
         ' The boxes are children of Panel1, so the client point is shifted by Panel1.Location into
         ' panel coordinates. The box is then offset by half its size. For example, with the
         ' pointer at client (258,130), a 80x90 box lands at (60,55).
-        pic.Location = Me.PointToClient(System.Windows.Forms.Control.MousePosition) - Panel1.Location - punt
+        pic.Location = Me.PointToClient(MousePosition) - Panel1.Location - punt
         pic.Refresh()
     End Sub
 
@@ -553,14 +553,14 @@ Public Class Form1
             ' box ends at the pointer. For example, with the panel at 158, the box at 28 and the
             ' pointer at client X 286, the width is 100. The designer MinimumSize of 30 clamps
             ' anything smaller.
-            pict.Width = Me.PointToClient(System.Windows.Forms.Control.MousePosition).X - Panel1.Location.X - pict.Location.X
+            pict.Width = Me.PointToClient(MousePosition).X - Panel1.Location.X - pict.Location.X
             ' The height is scaled by the ratio of new width to old width to keep proportions. For
             ' example, 80x90 widened to 100 gives 112.5, which is stored as 112.
             pict.Height = (pict.Height * pict.Width) / pos
             pict.Refresh()
             Dim punto As New Point(PictureBox9.Width / 2, PictureBox9.Height / 2)
             PictureBox9.BringToFront()
-            PictureBox9.Location = Me.PointToClient(System.Windows.Forms.Control.MousePosition) - Panel1.Location - punto
+            PictureBox9.Location = Me.PointToClient(MousePosition) - Panel1.Location - punto
 
             ' The labels use 13.33 pixels per centimetre. A 90-pixel height shows as 6.75. Label1
             ' is the height and Label2 is the width.

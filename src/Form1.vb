@@ -548,7 +548,7 @@ Public Class Form1
         If redi = True Then
             ' The old width is read before the assignment. MinimumSize keeps it at 30 or more, so
             ' the division below never divides by zero.
-            Dim pos As Integer = pict.Width
+            Dim anchoAnterior As Integer = pict.Width
             ' The new width is the pointer's client X minus the panel's X and the box's X, so the
             ' box ends at the pointer. For example, with the panel at 158, the box at 28 and the
             ' pointer at client X 286, the width is 100. The designer MinimumSize of 30 clamps
@@ -556,7 +556,7 @@ Public Class Form1
             pict.Width = Me.PointToClient(MousePosition).X - Panel1.Location.X - pict.Location.X
             ' The height is scaled by the ratio of new width to old width to keep proportions. For
             ' example, 80x90 widened to 100 gives 112.5, which is stored as 112.
-            pict.Height = (pict.Height * pict.Width) / pos
+            pict.Height = (pict.Height * pict.Width) / anchoAnterior
             pict.Refresh()
             Dim punto As New Point(PictureBox9.Width / 2, PictureBox9.Height / 2)
             PictureBox9.BringToFront()
